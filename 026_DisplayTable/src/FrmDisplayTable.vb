@@ -1,0 +1,16 @@
+Public Class FrmDisplayTable
+
+    Private Sub AuthorsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AuthorsBindingNavigatorSaveItem.Click
+        Me.Validate()
+        ' Commit the row still being edited, or Update below would not save it.
+        Me.AuthorsBindingSource.EndEdit()
+        Me.AuthorsTableAdapter.Update(Me.BooksDataSet.Authors)
+
+    End Sub
+
+    Private Sub FrmDisplayTable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is set, so this replaces the rows rather than appending.
+        Me.AuthorsTableAdapter.Fill(Me.BooksDataSet.Authors)
+
+    End Sub
+End Class
