@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 
-<Global.Microsoft.VisualBasic.CompilerServices.CompilerGeneratedAttribute(), _
+<Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "11.0.0.0"), _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
 Partial Friend NotInheritable Class Settings

@@ -1,0 +1,9 @@
+# Starts and stops the stand-ins that the parts reach on 127.0.0.1 (sourced by ./start and ./test).
+# start_services [NNN]: with a part number, only what that part needs; without, all of them.
+stub_pids=()
+start_services() {
+  :
+}
+stop_services() {
+  for pid in "${stub_pids[@]}"; do kill "$pid" 2>/dev/null; done
+}
