@@ -28,8 +28,9 @@ Public Module Helpers
         Return DirectCast(form.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>Closes every message box that opens while <paramref name="action"/> runs and returns their texts.</summary>
-    Public Function CloseMessageBoxes(ByVal action As Action) As List(Of String)
+    ''' <summary>Answers every modal window that opens while <paramref name="action"/> runs, by its button
+    ''' <paramref name="answer"/> where it has one, else by closing it, and returns their texts.</summary>
+    Public Function CloseMessageBoxes(ByVal action As Action, Optional ByVal answer As String = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick,
@@ -37,7 +38,8 @@ Public Module Helpers
                 For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If open.Modal Then
                         texts.Add(String.Join(vbLf, open.Controls.Cast(Of Control)().Select(Function(c) c.Text).Concat({open.Text, MessageText(open)})))
-                        open.Close()
+                        Dim button As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = answer)
+                        If button IsNot Nothing Then button.PerformClick() Else open.Close()
                     End If
                 Next
             End Sub
@@ -49,6 +51,30 @@ Public Module Helpers
         End Try
         Return texts
     End Function
+
+    ''' <summary>The form's client area as it stands on the screen.</summary>
+    Public Function Snapshot(ByVal form As Form) As Bitmap
+        form.Refresh()
+        Application.DoEvents()
+        Dim shot As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
+        Using g As Graphics = Graphics.FromImage(shot)
+            g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, form.ClientSize)
+        End Using
+        Return shot
+    End Function
+
+    Public Function SameColor(ByVal expected As Color, ByVal actual As Color) As Boolean
+        Return expected.ToArgb() = actual.ToArgb()
+    End Function
+
+    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Calls a control's protected On... method, as the event's source would.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal onMethod As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
 
     Private Function MessageText(ByVal box As Form) As String
         Dim field As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

@@ -50,8 +50,8 @@ Public Class FrmTreeViewDirectoryStructure
 
         'Used to derive a node name from the path provided by IO.Directory which is populated into a string array
         Dim strDirectory As String
-        ' strDisplay keeps the text after the last backslash, e.g. "C:\Data\Logs" gives "Logs".
-        ' With no backslash LastIndexOf returns -1, so the whole string is kept.
+        ' strDisplay keeps the text after the last separator, e.g. "C:\Data\Logs" gives "Logs".
+        ' With no separator LastIndexOf returns -1, so the whole string is kept.
         Dim strDisplay As String
 
         'Create a node for each directory that is found
@@ -69,7 +69,7 @@ Public Class FrmTreeViewDirectoryStructure
                 For Each strDirectory In directoryArray
 
                     'Remove path from the directory string in order to retrieve the name of the directory
-                    strDisplay = strDirectory.Substring(strDirectory.LastIndexOf("\") + 1)
+                    strDisplay = strDirectory.Substring(strDirectory.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
                     'Create a child node
                     childNode = New TreeNode(strDisplay)
