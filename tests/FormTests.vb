@@ -63,15 +63,6 @@ Public Class FormTests
         End Using
     End Sub
 
-    ''' <summary>What a CreateGraphics drawing left on screen, without repainting the form first.</summary>
-    Private Shared Function ScreenAfterDrawing(ByVal form As Form) As Bitmap
-        Dim shot As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
-        Using g As Graphics = Graphics.FromImage(shot)
-            g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, form.ClientSize)
-        End Using
-        Return shot
-    End Function
-
     <Fact>
     Public Sub CheckBoxTest_BoldThenItalicThenBoldAgain()
         Using form As New CheckBoxTest.FrmCheckBoxTest()

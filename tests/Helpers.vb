@@ -56,11 +56,21 @@ Public Module Helpers
     Public Function Snapshot(ByVal form As Form) As Bitmap
         form.Refresh()
         Application.DoEvents()
+        Return ScreenAfterDrawing(form)
+    End Function
+
+    ''' <summary>What a CreateGraphics drawing left on screen, without repainting the form first.</summary>
+    Public Function ScreenAfterDrawing(ByVal form As Form) As Bitmap
         Dim shot As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
         Using g As Graphics = Graphics.FromImage(shot)
             g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, form.ClientSize)
         End Using
         Return shot
+    End Function
+
+    ''' <summary>A private field of the form, such as a part's counter that no control shows.</summary>
+    Public Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
     Public Function SameColor(ByVal expected As Color, ByVal actual As Color) As Boolean
@@ -71,8 +81,8 @@ Public Module Helpers
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    ''' <summary>Calls a control's protected On... method, as the event's source would.</summary>
-    Public Sub Raise(ByVal target As Control, ByVal onMethod As String, ByVal e As EventArgs)
+    ''' <summary>Calls a component's protected On... method, as the event's source would.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal e As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 

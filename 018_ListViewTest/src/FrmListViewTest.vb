@@ -14,10 +14,10 @@ Public Class FrmListViewTest
 
         Dim folder As Image = _
            Image.FromFile(currentDirectory _
-           & "\images\folder.bmp")
+           & "/images/folder.bmp")
         Dim file As Image = _
            Image.FromFile(currentDirectory _
-           & "\images\file.bmp")
+           & "/images/file.bmp")
         ' The order of adding sets the image indexes: 0 is the folder icon and 1 is the file icon.
         fileFolder.Images.Add(folder)
         fileFolder.Images.Add(file)

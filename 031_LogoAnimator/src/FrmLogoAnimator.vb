@@ -15,7 +15,7 @@ Public Class FrmLogoAnimator
         For i = 0 To images.Length - 1
             ' Relative path resolves against the current directory; a missing frame throws, ending
             ' the load.
-            images(i) = Image.FromFile("images\brirador" & i & ".gif")
+            images(i) = Image.FromFile("images/brirador" & i & ".gif")
         Next
 
         ' display logo image

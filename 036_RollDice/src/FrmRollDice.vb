@@ -20,7 +20,7 @@ Public Class FrmRollDice
         ' Upper bound is exclusive, so faces run 1 to 6.
         intNumber = randomNumber.Next(1, 7)
         picDie.Image = Image.FromFile(IO.Directory.GetCurrentDirectory & _
-                                      "\Images\die" & intNumber & ".png")
+                                      "/Images/die" & intNumber & ".png")
 
     End Sub  'End of DisplayDie
 

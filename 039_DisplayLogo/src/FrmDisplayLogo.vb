@@ -6,7 +6,7 @@ Public Class FrmDisplayLogo
        ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Copy the image from the file to the variable.
-        imageValue = Image.FromFile("images\Logo.gif")
+        imageValue = Image.FromFile("images/Logo.gif")
 
         ' Copy the form's graphics object to the variable.
         graphicsObject = CreateGraphics()

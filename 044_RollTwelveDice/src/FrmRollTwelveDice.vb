@@ -66,7 +66,7 @@ Public Class FrmRollTwelveDice
         ' The upper bound is exclusive, giving faces 1 through 6.
         faceValue = randomObject.Next(1, 7)
         ' The path depends on the current working directory.
-        picDie.Image = Image.FromFile(Directory.GetCurrentDirectory & "\Images\die" & faceValue & ".png")
+        picDie.Image = Image.FromFile(Directory.GetCurrentDirectory & "/Images/die" & faceValue & ".png")
 
         ' Keep track of the frequency of each die value
         Select Case faceValue
