@@ -29,8 +29,8 @@ Public Module Helpers
     End Function
 
     ''' <summary>Answers every modal window that opens while <paramref name="action"/> runs, by its button
-    ''' <paramref name="answer"/> where it has one, else by closing it, and returns their texts.</summary>
-    Public Function CloseMessageBoxes(ByVal action As Action, Optional ByVal answer As String = Nothing) As List(Of String)
+    ''' <paramref name="answer"/> where it has one (after <paramref name="fill"/> fills it in), else by closing it, and returns their texts.</summary>
+    Public Function CloseMessageBoxes(ByVal action As Action, Optional ByVal answer As String = Nothing, Optional ByVal fill As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick,
@@ -38,6 +38,7 @@ Public Module Helpers
                 For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If open.Modal Then
                         texts.Add(String.Join(vbLf, open.Controls.Cast(Of Control)().Select(Function(c) c.Text).Concat({open.Text, MessageText(open)})))
+                        If fill IsNot Nothing Then fill(open)
                         Dim button As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = answer)
                         If button IsNot Nothing Then button.PerformClick() Else open.Close()
                     End If
@@ -77,7 +78,7 @@ Public Module Helpers
         Return expected.ToArgb() = actual.ToArgb()
     End Function
 
-    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+    Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 

@@ -30,6 +30,42 @@ Partial Public Class FrmBoard
         Application.Run(New FrmBoard())
     End Sub
 
+    'a move button's name (cmdRC) gives its row and column
+    Private Sub cmdAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim square As String = CType(sender, Button).Name.Substring(3)
+        Dim r As Integer = CInt(square.Substring(0, 1))
+        Dim c As Integer = CInt(square.Substring(1, 1))
+
+        ' A taken square changes nothing.
+        If game.ValidMove(r, c) Then
+            game(r, c) = mCurrentPlayerValue
+            Controls("lbl" & square).Text = If(mCurrentPlayerValue = 1, "X", "O")
+
+            Select Case game.GameStatus()
+                Case CTicTac.Status.X_WIN
+                    MessageBox.Show("X wins!", "Tic Tac Toe")
+                    NewGame()
+                Case CTicTac.Status.O_WIN
+                    MessageBox.Show("O wins!", "Tic Tac Toe")
+                    NewGame()
+                Case CTicTac.Status.DRAW
+                    MessageBox.Show("It's a draw!", "Tic Tac Toe")
+                    NewGame()
+                Case Else
+                    mCurrentPlayerValue = 3 - mCurrentPlayerValue
+            End Select
+        End If
+    End Sub
+
+    'clears the board and its labels; X moves first
+    Private Sub NewGame()
+        game.NewGame()
+        For Each square As String In {"00", "01", "02", "10", "11", "12", "20", "21", "22"}
+            Controls("lbl" & square).Text = ""
+        Next
+        mCurrentPlayerValue = 1
+    End Sub
+
     'holds the current player value
     Dim mCurrentPlayerValue As Integer
 
