@@ -8,14 +8,14 @@ Imports Xunit
 Public Module Helpers
 
     ''' <summary>Runs the named assembly's Sub Main on the given console input and returns what it printed.</summary>
-    Public Function RunMain(ByVal assemblyName As String, Optional ByVal input As String = "") As String
+    Public Function RunMain(ByVal assemblyName As String, Optional ByVal input As String = "", Optional ByVal args() As String = Nothing) As String
         Dim entry As MethodInfo = Assembly.Load(assemblyName).EntryPoint
         Dim oldOut As TextWriter = Console.Out, oldIn As TextReader = Console.In
         Dim output As New StringWriter()
         Console.SetOut(output)
         Console.SetIn(New StringReader(input))
         Try
-            entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, New Object() {New String() {}}))
+            entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, New Object() {If(args, New String() {})}))
         Finally
             Console.SetOut(oldOut)
             Console.SetIn(oldIn)
