@@ -23,6 +23,21 @@ Public Module Helpers
         Return output.ToString().Replace(vbCrLf, vbLf)
     End Function
 
+    Private ReadOnly settingsApplied As New HashSet(Of Type)
+
+    ''' <summary>Hands the values of the tests' App.config section for a part's settings class to that class.
+    ''' In the runner's AppDomain Mono's settings provider reads System.dll's config instead of the tests'.</summary>
+    Public Sub UseTestSettings(ByVal settingsType As Type)
+        SyncLock settingsApplied
+            If Not settingsApplied.Add(settingsType) Then Return
+            Dim section = DirectCast(Configuration.ConfigurationManager.GetSection("applicationSettings/" & settingsType.FullName), Configuration.ClientSettingsSection)
+            Dim settings = DirectCast(settingsType.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+            For Each setting As Configuration.SettingElement In section.Settings
+                settings(setting.Name) = setting.Value.ValueXml.InnerText
+            Next
+        End SyncLock
+    End Sub
+
     ''' <summary>The control of that name anywhere on the form.</summary>
     Public Function Find(Of T As Control)(ByVal form As Control, ByVal name As String) As T
         Return DirectCast(form.Controls.Find(name, True)(0), T)
