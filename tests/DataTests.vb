@@ -162,8 +162,9 @@ Public Class DataTests
                 Dim rows = Find(Of TextBox)(form, "txtDisplay").Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries).Skip(1).
                     Select(Function(row) row.Split({vbTab}, StringSplitOptions.RemoveEmptyEntries)).ToList()
                 Assert.Equal({"1", "2", "3", "4", "5", "6"}, rows.Select(Function(r) r(0)))
-                Assert.Equal(12 * roll, rows.Sum(Function(r) CInt(r(1))))
-                Assert.All(rows, Sub(r) Assert.Equal(String.Format("{0:P}", CInt(r(1)) / (12 * roll)), r(2)))
+                Dim total As Integer = 12 * roll
+                Assert.Equal(total, rows.Sum(Function(r) CInt(r(1))))
+                Assert.All(rows, Sub(r) Assert.Equal(String.Format("{0:P}", CInt(r(1)) / total), r(2)))
                 Assert.Equal(New Size(53, 53), Find(Of PictureBox)(form, "picDie12").Image.Size)
             Next
         End Using

@@ -30,10 +30,10 @@ Public Module Helpers
     Public Sub UseTestSettings(ByVal settingsType As Type)
         SyncLock settingsApplied
             If Not settingsApplied.Add(settingsType) Then Return
-            Dim section = DirectCast(Configuration.ConfigurationManager.GetSection("applicationSettings/" & settingsType.FullName), Configuration.ClientSettingsSection)
             Dim settings = DirectCast(settingsType.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
-            For Each setting As Configuration.SettingElement In section.Settings
-                settings(setting.Name) = setting.Value.ValueXml.InnerText
+            Dim config As XDocument = XDocument.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+            For Each setting As XElement In config.Root.Element("applicationSettings").Element(settingsType.FullName).Elements("setting")
+                settings(setting.@name) = setting.<value>.Value
             Next
         End SyncLock
     End Sub

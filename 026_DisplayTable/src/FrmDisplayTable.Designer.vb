@@ -180,6 +180,7 @@ Partial Class FrmDisplayTable
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.AuthorsDataGridView.AutoGenerateColumns = False
         Me.AuthorsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
+        Me.AuthorsDataGridView.AllowUserToAddRows = False
         Me.AuthorsDataGridView.DataSource = Me.AuthorsBindingSource
         Me.AuthorsDataGridView.Location = New System.Drawing.Point(0, 28)
         Me.AuthorsDataGridView.Name = "AuthorsDataGridView"
