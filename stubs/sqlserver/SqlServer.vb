@@ -246,7 +246,8 @@ Module SqlServer
         reply.Byte(&H81) : reply.UnsignedShort(reader.FieldCount)
         For column As Integer = 0 To reader.FieldCount - 1
             Dim declared As String = If(reader.GetDataTypeName(column), "").ToUpperInvariant()
-            Dim sample As Object = rows.Select(Function(r) r(column)).FirstOrDefault(Function(v) Not IsDBNull(v))
+            Dim index As Integer = column
+            Dim sample As Object = rows.Select(Function(r) r(index)).FirstOrDefault(Function(v) Not IsDBNull(v))
             If declared.Contains("INT") OrElse (declared = "" AndAlso TypeOf sample Is Long) Then
                 sizes(column) = If(declared.Contains("BIGINT") OrElse declared = "", 8, 4)
             End If

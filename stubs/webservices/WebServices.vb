@@ -56,7 +56,7 @@ Module WebServices
     End Sub
 
     Private Function ParseInteger(ByVal text As String) As BigInteger
-        Dim value As BigInteger
+        Dim value As BigInteger = BigInteger.Zero
         If text Is Nothing OrElse Not BigInteger.TryParse(text.Trim(), Globalization.NumberStyles.AllowLeadingSign, Globalization.CultureInfo.InvariantCulture, value) Then
             Throw New FormatException("'" & text & "' is not an integer.")
         End If
