@@ -52,7 +52,6 @@ Module SqlServer
                         Case &H10 : Login(message, reply)
                         Case &H1 : Batch(message, reply)
                         Case &H3 : Rpc(message, reply)
-                        Case &H6 : reply.Done(&HFD, &H20, 0, 0)
                         Case Else : Throw New InvalidDataException("TDS message type " & type & " is not served")
                     End Select
                     WriteMessage(stream, reply.ToArray())
@@ -154,41 +153,18 @@ Module SqlServer
         Run(CStr(values(0)), parameters, reply, True)
     End Sub
 
-    ' One parameter's TYPE_INFO and value, for the types SqlClient sends for these parts.
+    ' One parameter's TYPE_INFO and value, for the types SqlClient sends for these parts: INT and (N)VARCHAR.
     Private Function ReadValue(ByVal input As BinaryReader) As Object
         Dim type As Byte = input.ReadByte()
         Select Case type
-            Case &H26, &H6D, &H68                                   ' INTN, FLTN, BITN
+            Case &H26                                               ' INTN
                 input.ReadByte()
-                Dim length As Integer = input.ReadByte()
-                Select Case length
-                    Case 0 : Return Nothing
-                    Case 1 : Return CLng(input.ReadByte())
-                    Case 2 : Return CLng(input.ReadInt16())
-                    Case 4 : Return If(type = &H6D, CObj(CDbl(input.ReadSingle())), CLng(input.ReadInt32()))
-                    Case Else : Return If(type = &H6D, CObj(input.ReadDouble()), input.ReadInt64())
-                End Select
-            Case &H38 : Return CLng(input.ReadInt32())
-            Case &H7F : Return input.ReadInt64()
-            Case &HA7, &HAF, &HE7, &HEF                             ' (N)VARCHAR, (N)CHAR
-                Dim maxLength As Integer = input.ReadUInt16()
-                input.ReadBytes(5)
-                Dim data() As Byte
-                If maxLength = &HFFFF Then
-                    If input.ReadUInt64() = &HFFFFFFFFFFFFFFFFUL Then Return Nothing
-                    Dim plp As New MemoryStream()
-                    Do
-                        Dim chunk As Integer = input.ReadInt32()
-                        If chunk = 0 Then Exit Do
-                        plp.Write(input.ReadBytes(chunk), 0, chunk)
-                    Loop
-                    data = plp.ToArray()
-                Else
-                    Dim length As Integer = input.ReadUInt16()
-                    If length = &HFFFF Then Return Nothing
-                    data = input.ReadBytes(length)
-                End If
-                Return If(type >= &HE7, Encoding.Unicode, Encoding.GetEncoding(28591)).GetString(data)
+                Return If(input.ReadByte() = 0, Nothing, CObj(CLng(input.ReadInt32())))
+            Case &HA7, &HE7                                         ' VARCHAR, NVARCHAR
+                input.ReadBytes(2 + 5)
+                Dim length As Integer = input.ReadUInt16()
+                If length = &HFFFF Then Return Nothing
+                Return If(type = &HE7, Encoding.Unicode, Encoding.GetEncoding(28591)).GetString(input.ReadBytes(length))
         End Select
         Throw New InvalidDataException("Parameter type " & type & " is not served")
     End Function
