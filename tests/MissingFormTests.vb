@@ -28,6 +28,15 @@ Public Class MissingFormTests
                                  End Sub)
     End Function
 
+    ''' <summary>Whether the label's text is drawn: pixels of its text colour inside its border.</summary>
+    Private Shared Function ShowsItsText(ByVal board As Form, ByVal square As Label) As Boolean
+        Using shot As Bitmap = Snapshot(board)
+            Dim inside As Rectangle = Rectangle.Inflate(square.Bounds, -3, -3)
+            Return Enumerable.Range(inside.Left, inside.Width).Any(
+                Function(x) Enumerable.Range(inside.Top, inside.Height).Any(Function(y) SameColor(square.ForeColor, shot.GetPixel(x, y))))
+        End Using
+    End Function
+
     <Fact>
     Public Sub TicTacToe_XWinsAndANewGameStarts()
         Using board As New TicTacToe.FrmBoard()
@@ -35,6 +44,7 @@ Public Class MissingFormTests
             Assert.Empty(Play(board, "00", "10", "01"))
             Assert.Equal("X", Find(Of Label)(board, "lbl00").Text)
             Assert.Equal("O", Find(Of Label)(board, "lbl10").Text)
+            Assert.True(ShowsItsText(board, Find(Of Label)(board, "lbl00")) AndAlso ShowsItsText(board, Find(Of Label)(board, "lbl10")))
             Assert.Contains("X wins!", Assert.Single(Play(board, "11", "02")))
             Assert.All({"00", "01", "02", "10", "11"}, Sub(square) Assert.Equal("", Find(Of Label)(board, "lbl" & square).Text))
             Play(board, "22")

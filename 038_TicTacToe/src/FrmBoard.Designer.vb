@@ -50,7 +50,7 @@ Partial Class FrmBoard
         'lbl11
         '
         Me.lbl11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl11.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl11.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl11.Location = New System.Drawing.Point(96, 96)
         Me.lbl11.Name = "lbl11"
         Me.lbl11.Size = New System.Drawing.Size(72, 72)
@@ -60,7 +60,7 @@ Partial Class FrmBoard
         'lbl10
         '
         Me.lbl10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl10.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl10.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl10.Location = New System.Drawing.Point(24, 96)
         Me.lbl10.Name = "lbl10"
         Me.lbl10.Size = New System.Drawing.Size(72, 72)
@@ -79,7 +79,7 @@ Partial Class FrmBoard
         'lbl12
         '
         Me.lbl12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl12.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl12.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl12.Location = New System.Drawing.Point(168, 96)
         Me.lbl12.Name = "lbl12"
         Me.lbl12.Size = New System.Drawing.Size(72, 72)
@@ -98,7 +98,7 @@ Partial Class FrmBoard
         'lbl22
         '
         Me.lbl22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl22.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl22.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl22.Location = New System.Drawing.Point(168, 168)
         Me.lbl22.Name = "lbl22"
         Me.lbl22.Size = New System.Drawing.Size(72, 72)
@@ -135,7 +135,7 @@ Partial Class FrmBoard
         'lbl20
         '
         Me.lbl20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl20.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl20.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl20.Location = New System.Drawing.Point(24, 168)
         Me.lbl20.Name = "lbl20"
         Me.lbl20.Size = New System.Drawing.Size(72, 72)
@@ -145,7 +145,7 @@ Partial Class FrmBoard
         'lbl21
         '
         Me.lbl21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl21.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl21.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl21.Location = New System.Drawing.Point(96, 168)
         Me.lbl21.Name = "lbl21"
         Me.lbl21.Size = New System.Drawing.Size(72, 72)
@@ -155,7 +155,7 @@ Partial Class FrmBoard
         'lbl00
         '
         Me.lbl00.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl00.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl00.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl00.Location = New System.Drawing.Point(24, 24)
         Me.lbl00.Name = "lbl00"
         Me.lbl00.Size = New System.Drawing.Size(72, 72)
@@ -165,7 +165,7 @@ Partial Class FrmBoard
         'lbl01
         '
         Me.lbl01.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl01.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl01.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl01.Location = New System.Drawing.Point(96, 24)
         Me.lbl01.Name = "lbl01"
         Me.lbl01.Size = New System.Drawing.Size(72, 72)
@@ -175,7 +175,7 @@ Partial Class FrmBoard
         'lbl02
         '
         Me.lbl02.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl02.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl02.Font = New System.Drawing.Font("Microsoft Sans Serif", 44.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl02.Location = New System.Drawing.Point(168, 24)
         Me.lbl02.Name = "lbl02"
         Me.lbl02.Size = New System.Drawing.Size(72, 72)

@@ -39,7 +39,11 @@ Partial Public Class FrmBoard
         ' A taken square changes nothing.
         If game.ValidMove(r, c) Then
             game(r, c) = mCurrentPlayerValue
-            Controls("lbl" & square).Text = If(mCurrentPlayerValue = 1, "X", "O")
+            If mCurrentPlayerValue = 1 Then
+                Controls("lbl" & square).Text = "X"
+            Else
+                Controls("lbl" & square).Text = "O"
+            End If
 
             Select Case game.GameStatus()
                 Case CTicTac.Status.X_WIN
@@ -59,9 +63,12 @@ Partial Public Class FrmBoard
 
     'clears the board and its labels; X moves first
     Private Sub NewGame()
+        Dim r, c As Integer
         game.NewGame()
-        For Each square As String In {"00", "01", "02", "10", "11", "12", "20", "21", "22"}
-            Controls("lbl" & square).Text = ""
+        For r = 0 To 2
+            For c = 0 To 2
+                Controls("lbl" & r & c).Text = ""
+            Next
         Next
         mCurrentPlayerValue = 1
     End Sub
