@@ -51,8 +51,9 @@ Public Class FormTests
         Using form As New ComboBoxTest.FrmComboBoxTest()
             form.Show()
             Dim shapes = Find(Of ComboBox)(form, "cboImage")
-            shapes.SelectedIndex = 5                                         ' Filled Square
-            Using shot As Bitmap = ScreenAfterDrawing(form)
+            shapes.SelectedIndex = 5                                         ' Filled Square, still there once the form repaints
+            Using shot As Bitmap = Snapshot(form)
+                Assert.True(SameColor(Color.DarkRed, shot.GetPixel(125, 125)))
                 Assert.True(SameColor(Color.DarkRed, shot.GetPixel(190, 190)))
             End Using
             shapes.SelectedIndex = 0                                         ' Circle: its outline, not its centre

@@ -3,7 +3,7 @@ Public Class FrmComboBoxTest
     ' Draw an image whose shape is selected in a combo box.
     Private Sub cboImage_SelectedIndexChanged( _
         ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles cboImage.SelectedIndexChanged
+        Handles cboImage.SelectedIndexChanged, Me.Paint
         Dim g As Graphics = Me.CreateGraphics
         Dim pen_red As New Pen(Color.DarkRed)
         Dim brush_red As New SolidBrush(Color.DarkRed)
