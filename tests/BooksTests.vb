@@ -53,15 +53,20 @@ Public Class BooksTests
             Dim source = DirectCast(Field(form, "_AuthorsBindingSource"), BindingSource)
             Dim navigator = Find(Of BindingNavigator)(form, "AuthorsBindingNavigator")
             Dim click = Sub(item As String) navigator.Items(item).PerformClick()
-            source.Position = 1
-            DirectCast(source.Current, DataRowView)("FirstName") = "Robert"
+            Dim typeIn = Sub(row As Integer, column As String, text As String)
+                             grid.CurrentCell = grid.Rows(row).Cells(column)
+                             grid.BeginEdit(True)
+                             grid.EditingControl.Text = text
+                         End Sub
             source.Position = 2
             click("BindingNavigatorDeleteItem")
-            click("BindingNavigatorAddNewItem")
-            source.Position = source.Count - 1          ' the new row, as a click on it selects it
-            DirectCast(source.Current, DataRowView)("FirstName") = "Dora"
-            DirectCast(source.Current, DataRowView)("LastName") = "Newcomer"
+            typeIn(1, "DataGridViewTextBoxColumn2", "Robert")   ' Save while the cell is still in edit
             click("AuthorsBindingNavigatorSaveItem")
+            click("BindingNavigatorAddNewItem")
+            typeIn(2, "DataGridViewTextBoxColumn2", "Dora")
+            typeIn(2, "DataGridViewTextBoxColumn3", "Newcomer")
+            click("AuthorsBindingNavigatorSaveItem")
+            Assert.Equal(3, grid.Rows.Count)
         End Using
         Using form As New DisplayTable.FrmDisplayTable()
             form.Show()
