@@ -62,12 +62,23 @@ Public Class DataTests
             Assert.Equal(1, items().First(Function(i) i.Text = "folder.bmp").ImageIndex)
             Assert.Equal(1, items().First(Function(i) i.Text = "file.bmp").ImageIndex)
             Assert.True(Directory.Exists(display.Text))
-            Assert.Equal(Path.Combine(start, "images"), Path.GetFullPath(display.Text.Replace("\", "/")))
+            Assert.Equal(Path.Combine(start, "images"), display.Text)
 
             items()(0).Selected = True
             Raise(browser, "OnClick", EventArgs.Empty)
             Assert.Equal(start, display.Text)
             Assert.Contains("images", items().Select(Function(i) i.Text))
+
+            Dim levels() As String = start.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
+            For Each level As String In levels                  ' up to the root, then into the start's first folder
+                items()(0).Selected = True
+                Raise(browser, "OnClick", EventArgs.Empty)
+            Next
+            Assert.Equal("/", display.Text)
+            items().First(Function(i) i.Text = levels(0)).Selected = True
+            Raise(browser, "OnClick", EventArgs.Empty)
+            Assert.Equal("/" & levels(0), display.Text)
+            Assert.Contains(levels(1), items().Select(Function(i) i.Text))
         End Using
     End Sub
 

@@ -56,17 +56,17 @@ Public Class FrmListViewTest
 
                 ' check whether directory exists
                 ' the user may have chosen a file
-                If Directory.Exists(currentDirectory & "\" & chosen) = _
+                If Directory.Exists(Path.Combine(currentDirectory, chosen)) = _
                    True Then
 
                     ' normalize string or directory structure
-                    If currentDirectory = "C:\" Then
-                        ' "C:\" already ends in a separator, so no second backslash is added here.
+                    If currentDirectory = "/" Then
+                        ' "/" already ends in a separator, so no second one is added here.
                         LoadFilesInDirectory(currentDirectory _
                            & chosen)
                     Else
                         LoadFilesInDirectory(currentDirectory _
-                           & "\" & chosen)
+                           & "/" & chosen)
                     End If ' end if
 
                     lblDisplay.Text = currentDirectory
