@@ -38,6 +38,12 @@ Public Class DataTests
             Find(Of Button)(form, "btnValidate").PerformClick()
             Assert.NotEqual("Document is valid", console.Text)
             Assert.Contains("title", console.Text)
+            Dim broken As String = Path.GetTempFileName()
+            File.WriteAllText(broken, "<booklist><book>")         ' typed in, and cut off
+            files.Text = broken
+            Find(Of Button)(form, "btnValidate").PerformClick()
+            File.Delete(broken)
+            Assert.NotEqual("Document is valid", console.Text)
             files.SelectedItem = "book.xml"
             Find(Of Button)(form, "btnValidate").PerformClick()
             Assert.Equal("Document is valid", console.Text)
@@ -92,7 +98,7 @@ Public Class DataTests
             Assert.Equal({"XmlDeclaration", "letter"}, texts(root))
             Dim letter As TreeNode = root.Nodes(1)
             Assert.Equal({"contact", "salutation", "paragraph", "closing", "signature"}, texts(letter))
-            Assert.Equal({"name", "address", "Element"}, texts(letter.Nodes(0)))
+            Assert.Equal({"name", "address", "flag"}, texts(letter.Nodes(0)))
             Assert.Equal({"Jane Doe"}, texts(letter.Nodes(0).Nodes(0)))
             Assert.Equal({"Dear Sir:"}, texts(letter.Nodes(1)))
         End Using
@@ -150,6 +156,8 @@ Public Class DataTests
         Using form As New DisplayLogo.FrmDisplayLogo()
             form.Show()
             Application.DoEvents()
+            Find(Of TextBox)(form, "widthTextBox").Text = ""
+            Assert.Contains(" Height and Width must be whole numbers", Assert.Single(CloseMessageBoxes(Sub() Find(Of Button)(form, "btnSet").PerformClick())))
             Find(Of TextBox)(form, "widthTextBox").Text = "376"
             Find(Of TextBox)(form, "heightTextBox").Text = "100"
             Dim texts = CloseMessageBoxes(Sub() Find(Of Button)(form, "btnSet").PerformClick())

@@ -120,8 +120,15 @@ Public Class FormTests
     Public Sub ShowColors_ColourNameAndArgbValueChangeThePainting()
         Using form As New ShowColors.FrmShowColors()
             form.Show()
+            Dim caption = Function()                                ' the strip above the rectangles, where the colour's name is
+                              Using shot As Bitmap = Snapshot(form)
+                                  Return String.Join(",", From x In Enumerable.Range(40, 160) From y In Enumerable.Range(5, 14) Select shot.GetPixel(x, y).ToArgb())
+                              End Using
+                          End Function
+            Dim wheat As String = caption()
             Find(Of TextBox)(form, "txtColorName").Text = "Red"
             Find(Of Button)(form, "btnColorName").PerformClick()
+            Assert.NotEqual(wheat, caption())
             For Each component In {"txtAlpha", "txtRed", "txtBlue"}
                 Find(Of TextBox)(form, component).Text = If(component = "txtAlpha", "255", "0")
             Next
@@ -131,6 +138,11 @@ Public Class FormTests
                 Assert.True(SameColor(Color.Red, shot.GetPixel(50, 25)))        ' background rectangle alone
                 Assert.True(SameColor(Color.Lime, shot.GetPixel(200, 150)))     ' front rectangle, opaque now
                 Assert.True(SameColor(Color.Lime, shot.GetPixel(100, 100)))     ' and over the background
+            End Using
+            Find(Of TextBox)(form, "txtAlpha").Text = ""
+            Assert.Contains("whole numbers from 0 to 255", Assert.Single(CloseMessageBoxes(Sub() Find(Of Button)(form, "btnColorValue").PerformClick())))
+            Using shot As Bitmap = Snapshot(form)
+                Assert.True(SameColor(Color.Lime, shot.GetPixel(200, 150)))
             End Using
         End Using
     End Sub
@@ -157,6 +169,8 @@ Public Class FormTests
         Dim root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(root, "a", "a1"))
         Directory.CreateDirectory(Path.Combine(root, "b"))
+        Dim deep As String = String.Join("/", Enumerable.Repeat(New String("d"c, 200), 21))   ' deeper than a path may be named
+        Process.Start("mkdir", "-p " & Path.Combine(root, "b", deep)).WaitForExit()
         Try
             Using form As New TreeViewDirectoryStructureTest.FrmTreeViewDirectoryStructure()
                 form.Show()
@@ -167,6 +181,11 @@ Public Class FormTests
                 Assert.Equal(root, top.Text)
                 Assert.Equal({"a", "b"}, top.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).OrderBy(Function(t) t))
                 Assert.Equal("a1", Assert.Single(top.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "a").Nodes.Cast(Of TreeNode)()).Text)
+                Dim node As TreeNode = top.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "b")
+                Do While node.Nodes.Count > 0
+                    node = node.Nodes(0)
+                Loop
+                Assert.Equal("Cannot be read", node.Text)
 
                 Find(Of TextBox)(form, "txtInput").Text = Path.Combine(root, "none")
                 Dim texts = CloseMessageBoxes(Sub() Find(Of Button)(form, "btnEnter").PerformClick())
@@ -174,7 +193,7 @@ Public Class FormTests
                 Assert.Empty(tree.Nodes)
             End Using
         Finally
-            Directory.Delete(root, True)
+            Process.Start("rm", "-rf " & root).WaitForExit()
         End Try
     End Sub
 

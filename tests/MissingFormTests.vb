@@ -72,8 +72,17 @@ Public Class MissingFormTests
             Using form As New CreateFile.frmCreateFile()
                 form.Show()
                 Dim enter = Find(Of Button)(form, "btnEnter")
+                IO.File.WriteAllBytes(file, New Byte(9999) {})         ' an older, longer file, overwritten when asked
                 CloseMessageBoxes(Sub() Find(Of Button)(form, "btnSave").PerformClick(), "Save",
-                                  Sub(dialog) AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file)
+                                  Sub(dialog)
+                                      AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                      Dim overwrite As New Timer() With {.Interval = 50}   ' answers "overwrite it?", asked inside Save's click
+                                      AddHandler overwrite.Tick, Sub()
+                                                                     Dim ok = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).SelectMany(AddressOf AllControls).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
+                                                                     If ok IsNot Nothing Then overwrite.Stop() : ok.PerformClick()
+                                                                 End Sub
+                                      overwrite.Start()
+                                  End Sub)
                 Assert.True(enter.Enabled)
                 Assert.False(Find(Of Button)(form, "btnSave").Enabled)
                 Dim typeIn = Function(account As String, balance As String)

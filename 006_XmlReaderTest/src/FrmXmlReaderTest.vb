@@ -38,6 +38,7 @@ Public Class FrmXmlReaderTest
                     Tabs = Tabs - 1
             End Select
         End While
+        xmlReader.Close()
 
     End Sub
     Private Sub TabOutput(ByVal number As Integer)

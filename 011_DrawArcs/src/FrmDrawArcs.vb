@@ -45,6 +45,10 @@ Public Class FrmDrawArcs
         g.DrawRectangle(redPen, rect)
         g.FillPie(blueBrush, rect, 0, -270)
 
+        redPen.Dispose()
+        bluePen.Dispose()
+        blueBrush.Dispose()
+
     End Sub
 
 End Class

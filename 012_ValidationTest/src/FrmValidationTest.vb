@@ -29,24 +29,31 @@ Public Class FrmValidationTest
         AddHandler settings.ValidationEventHandler, AddressOf ValidationError
 
         ' configuration object completed - create new validating XmlReader
-        Dim validator As XmlReader = XmlReader.Create(cboFiles.Text, settings)
+        Dim validator As XmlReader = Nothing
+        Try
+            validator = XmlReader.Create(cboFiles.Text, settings)
 
-        ' read the XML document and check for errors
-        Do While validator.Read()
-        Loop
+            ' read the XML document and check for errors
+            Do While validator.Read()
+            Loop
 
-        ' output simple message if no invalid elements are encountered
-        If valid Then
-            ' When invalid, the label keeps the text set by ValidationError.
-            lblConsole.Text = "Document is valid"
+            ' output simple message if no invalid elements are encountered
+            If valid Then
+                ' When invalid, the label keeps the text set by ValidationError.
+                lblConsole.Text = "Document is valid"
 
-        End If
+            End If
 
-        ' Needed because valid is a form field: without this, one invalid run leaves it False and
-        ' no later click shows the valid message.
-        valid = True ' reset valid to its default value
+        Catch ex As Exception When TypeOf ex Is XmlException OrElse TypeOf ex Is IOException
+            ' A file that is missing or not well-formed is reported in the label as well.
+            lblConsole.Text = ex.Message
+        Finally
+            ' Needed because valid is a form field: without this, one invalid run leaves it False and
+            ' no later click shows the valid message.
+            valid = True ' reset valid to its default value
 
-        validator.Close()
+            If validator IsNot Nothing Then validator.Close()
+        End Try
     End Sub ' end btnValidate_Click procedure
 
     ' event handler returns error message describing validation error

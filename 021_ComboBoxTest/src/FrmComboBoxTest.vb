@@ -36,5 +36,7 @@ Public Class FrmComboBoxTest
         End Select
 
         g.Dispose()
+        pen_red.Dispose()
+        brush_red.Dispose()
     End Sub
 End Class

@@ -15,6 +15,7 @@ Public Class FrmXmlDom
         tree.Text = "letter.xml"
         treeXml.Nodes.Add(tree)
         BuildTree(reader, tree)
+        reader.Close()
 
     End Sub
 
@@ -43,7 +44,7 @@ Public Class FrmXmlDom
                         treeNode.Nodes.Add(childNode)
                         treeNode = childNode
                     Else
-                        childNode.Text = reader.NodeType.ToString()
+                        childNode.Text = reader.Name
                         treeNode.Nodes.Add(childNode)
                     End If
                     Exit Select

@@ -19,6 +19,7 @@ Public Class FrmRollDice
         Dim intNumber As Integer
         ' Upper bound is exclusive, so faces run 1 to 6.
         intNumber = randomNumber.Next(1, 7)
+        If picDie.Image IsNot Nothing Then picDie.Image.Dispose()
         picDie.Image = Image.FromFile(IO.Directory.GetCurrentDirectory & _
                                       "/Images/die" & intNumber & ".png")
 

@@ -14,9 +14,13 @@ Public Class FrmDisplayLogo
     End Sub
 
     Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
-        ' Non-numeric text throws FormatException.
-        Dim width As Integer = Convert.ToInt32(widthTextBox.Text)
-        Dim height As Integer = Convert.ToInt32(heightTextBox.Text)
+        ' Empty or non-numeric text is refused.
+        Dim width As Integer
+        Dim height As Integer
+        If Not Integer.TryParse(widthTextBox.Text, width) OrElse Not Integer.TryParse(heightTextBox.Text, height) Then
+            MessageBox.Show(" Height and Width must be whole numbers")
+            Return
+        End If
 
         ' Test for using too much of the display.
         If (width > 375) Or (height > 225) Then

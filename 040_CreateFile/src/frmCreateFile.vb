@@ -35,7 +35,7 @@ Public Class frmCreateFile
             Try
                 ' open file
                 output = New FileStream(fileName,
-             FileMode.OpenOrCreate, FileAccess.Write)
+             FileMode.Create, FileAccess.Write)
                 ' Save is disabled once a stream is open, and Enter is enabled only now, because
                 ' btnEnter_Click writes to output without checking it.
                 btnSave.Enabled = False
@@ -83,6 +83,9 @@ Public Class frmCreateFile
             Catch ex As FormatException
                 MessageBox.Show("Invalid Format", "Error",
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As OverflowException
+                MessageBox.Show("Invalid Format", "Error",
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -104,5 +107,10 @@ Public Class frmCreateFile
         End If
 
         Application.Exit()
+    End Sub
+
+    ' closing the window without Exit closes the file too
+    Private Sub frmCreateFile_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If Not Me.output Is Nothing Then Me.output.Close()
     End Sub
 End Class

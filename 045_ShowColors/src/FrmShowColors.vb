@@ -16,13 +16,15 @@ Public Class FrmShowColors
         blackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
         colorBrush = New System.Drawing.SolidBrush(System.Drawing.Color.White)
         g.FillRectangle(colorBrush, 4, 4, 275, 180)
-        g.DrawString(Me.BackColor.Name, Me.Font, blackBrush, 40, 5)
+        g.DrawString(backgroundColor.Name, Me.Font, blackBrush, 40, 5)
         colorBrush.Color = backgroundColor
         g.FillRectangle(colorBrush, 45, 20, 150, 120)
         g.DrawString("Alpha: " & foregroundColor.A & " Red: " & foregroundColor.R & " Green: " & foregroundColor.G & " Blue: " & foregroundColor.B, Me.Font, blackBrush, 55, 165)
         ' Drawn last so it blends over the background rectangle where they overlap.
         colorBrush.Color = foregroundColor
         g.FillRectangle(colorBrush, 65, 35, 170, 130)
+        blackBrush.Dispose()
+        colorBrush.Dispose()
     End Sub
 
     Private Sub btnColorName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorName.Click
@@ -35,9 +37,12 @@ Public Class FrmShowColors
     End Sub
     Private Sub btnColorValue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorValue.Click
 
-        ' Non-numeric or empty text throws FormatException, and values outside 0–255 make FromArgb
-        ' throw ArgumentException.
-        foregroundColor = System.Drawing.Color.FromArgb(Convert.ToInt32(txtAlpha.Text), Convert.ToInt32(txtRed.Text), Convert.ToInt32(txtGreen.Text), Convert.ToInt32(txtBlue.Text))
+        ' Non-numeric or empty text, and values outside 0–255, are refused and the color stays.
+        Try
+            foregroundColor = System.Drawing.Color.FromArgb(Convert.ToInt32(txtAlpha.Text), Convert.ToInt32(txtRed.Text), Convert.ToInt32(txtGreen.Text), Convert.ToInt32(txtBlue.Text))
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is ArgumentException
+            MessageBox.Show("Alpha, Red, Green and Blue must be whole numbers from 0 to 255")
+        End Try
 
         Me.Invalidate()
 

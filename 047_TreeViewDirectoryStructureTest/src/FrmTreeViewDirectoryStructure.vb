@@ -88,9 +88,12 @@ Public Class FrmTreeViewDirectoryStructure
             'If a security exception is encounter whilst accessing the directory record it in the list
         Catch ex As UnauthorizedAccessException
             ' Only this call's failed listing is marked, so a denied folder shows this one child
-            ' and its siblings keep loading. Exceptions other than UnauthorizedAccessException are
-            ' not caught here and pass up to btnEnter_Click.
+            ' and its siblings keep loading.
             parentNode.Nodes.Add("Access denied")
+
+            'A path too long, or a folder that vanished during the scan, is marked the same way
+        Catch ex As IO.IOException
+            parentNode.Nodes.Add("Cannot be read")
 
         End Try
 
