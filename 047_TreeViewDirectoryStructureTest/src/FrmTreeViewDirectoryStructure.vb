@@ -91,7 +91,7 @@ Public Class FrmTreeViewDirectoryStructure
             ' and its siblings keep loading.
             parentNode.Nodes.Add("Access denied")
 
-            'A path too long, or a folder that vanished during the scan, is marked the same way
+            'A path too long, or a folder that vanished during the scan, gets a child node of its own
         Catch ex As IO.IOException
             parentNode.Nodes.Add("Cannot be read")
 
