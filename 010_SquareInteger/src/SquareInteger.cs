@@ -1,6 +1,4 @@
-using Microsoft.VisualBasic;
 using System;
-using System.Runtime.CompilerServices;
 
 namespace SquareInteger
 {
@@ -12,16 +10,12 @@ namespace SquareInteger
 		{
 			Console.WriteLine("Number\tSquare");
 			int x = 1;
-			int y;
-			int next;
 			do {
 				Console.WriteLine(x + "\t" + Square(x));
 				// checked makes an int overflow throw OverflowException instead of wrapping; the
 				// loop stops at 11 long before that.
 				x = checked(x + 1);
-				next = x;
-				y = 10;
-			} while (next <= y);
+			} while (x <= 10);
 		}
 		public static int Square(int y)
 		{
