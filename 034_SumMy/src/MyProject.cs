@@ -62,20 +62,16 @@ namespace Sum
         [STAThread]
         public static void Main()
         {
-            int a = 0;
-            int b = 2;
-            int cVar;
-            int dVar;
+            int sum = 0;
+            int number = 2;
             do
             {
-                a = checked(a + b);
-                b = checked(b + 2);
-                dVar = b;
-                cVar = 100;
+                sum = checked(sum + number);
+                number = checked(number + 2);
             }
-            while (dVar <= cVar);
+            while (number <= 100);
 
-            MessageBox.Show("The sum is " + Conversions.ToString(a), "Sum even integers from 2 to 100", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+            MessageBox.Show("The sum is " + sum, "Sum even integers from 2 to 100", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
         }
     }
 }
