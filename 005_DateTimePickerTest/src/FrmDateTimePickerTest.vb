@@ -14,15 +14,15 @@ Public Class FrmDateTimePickerTest
         'here we use a method called AddDays to add a certain number of days to the provided date. In this case, we want to add 3 days when a Friday, Saturday or Sunday is set
         'and 2 days if any other day of the week is set on dropOffDateTimePicker
 
-        Dim intCurrentDate As DateTime = dropOffDateTimePicker.Value
+        Dim currentDate As DateTime = dropOffDateTimePicker.Value
 
         ' Friday, Saturday and Sunday add three days, so a Friday drop-off shows Monday; a
         ' Thursday adds two and shows Saturday.
-        If intCurrentDate.DayOfWeek = DayOfWeek.Friday Or intCurrentDate.DayOfWeek = DayOfWeek.Saturday Or intCurrentDate.DayOfWeek = DayOfWeek.Sunday Then
+        If currentDate.DayOfWeek = DayOfWeek.Friday Or currentDate.DayOfWeek = DayOfWeek.Saturday Or currentDate.DayOfWeek = DayOfWeek.Sunday Then
             ' Value keeps the time of day, but ToLongDateString shows only the date.
-            lblOutput.Text = intCurrentDate.AddDays(3).ToLongDateString
+            lblOutput.Text = currentDate.AddDays(3).ToLongDateString
         Else
-            lblOutput.Text = intCurrentDate.AddDays(2).ToLongDateString
+            lblOutput.Text = currentDate.AddDays(2).ToLongDateString
         End If
 
 
