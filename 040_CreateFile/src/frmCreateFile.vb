@@ -53,20 +53,20 @@ Public Class frmCreateFile
         Dim record As New RecordSerializable
 
         ' A blank account number skips the record entirely.
-        If Not recordInfo(Convert.ToInt32(RecordindexElement.ACCOUNT)) = "" Then
+        If Not recordInfo(RecordindexElement.ACCOUNT) = "" Then
             Try
                 ' get account number value from text box
-                Dim accountNumber As Integer = Integer.Parse(recordInfo(Convert.ToInt32(RecordindexElement.ACCOUNT)))
+                Dim accountNumber As Integer = Integer.Parse(recordInfo(RecordindexElement.ACCOUNT))
 
                 ' determine whether it is valid
                 If accountNumber > 0 Then
                     ' store record in RecordSerializable object
                     With record
                         .Account = accountNumber
-                        .FirstName = recordInfo(Convert.ToInt32(RecordindexElement.FIRSTNAME))
-                        .LastName = recordInfo(Convert.ToInt32(RecordindexElement.LASTNAME))
+                        .FirstName = recordInfo(RecordindexElement.FIRSTNAME)
+                        .LastName = recordInfo(RecordindexElement.LASTNAME)
                         ' If the balance fails to parse, the record is never serialized.
-                        .Balance = Decimal.Parse(recordInfo(Convert.ToInt32(RecordindexElement.BALANCE)))
+                        .Balance = Decimal.Parse(recordInfo(RecordindexElement.BALANCE))
                     End With
 
                     ' write record to file: stream, object
