@@ -37,15 +37,12 @@ Public Class FrmXmlDom
                     Exit Select
 
                 Case XmlNodeType.Element
+                    childNode.Text = reader.Name
+                    treeNode.Nodes.Add(childNode)
                     ' An empty element has no EndElement, so it must not become the current
                     ' branch.
                     If Not reader.IsEmptyElement Then
-                        childNode.Text = reader.Name
-                        treeNode.Nodes.Add(childNode)
                         treeNode = childNode
-                    Else
-                        childNode.Text = reader.Name
-                        treeNode.Nodes.Add(childNode)
                     End If
                     Exit Select
 
