@@ -80,10 +80,7 @@ Public Class frmCreateFile
             Catch ex As SerializationException
                 MessageBox.Show("Error Writing to File", "Error",
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Catch ex As FormatException
-                MessageBox.Show("Invalid Format", "Error",
-                MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Catch ex As OverflowException
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                 MessageBox.Show("Invalid Format", "Error",
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
