@@ -13,6 +13,8 @@ Imports Mono.Data.Sqlite
 Module SqlServer
 
     Private Const PacketSize As Integer = 4096
+    ' The collation of the server and of every text column: locale 1033 (en-US), sort order 52.
+    Private ReadOnly Collation() As Byte = {9, 4, &HD0, 0, &H34}
     Private database As SqliteConnection
     Private user, password As String
 
@@ -115,7 +117,7 @@ Module SqlServer
         End If
         Dim catalog As String = text(68)
         reply.EnvChange(1, If(catalog = "", "Books", catalog), "master")
-        reply.Byte(&HE3) : reply.UnsignedShort(8) : reply.Byte(7) : reply.Byte(5) : reply.Bytes({9, 4, &HD0, 0, &H34}) : reply.Byte(0)
+        reply.Byte(&HE3) : reply.UnsignedShort(8) : reply.Byte(7) : reply.Byte(5) : reply.Bytes(Collation) : reply.Byte(0)
         reply.EnvChange(4, CStr(PacketSize), CStr(PacketSize))
         Dim program() As Byte = Encoding.Unicode.GetBytes("SQL Server stand-in")
         reply.Byte(&HAD) : reply.UnsignedShort(10 + program.Length)
@@ -231,7 +233,7 @@ Module SqlServer
             If sizes(column) > 0 Then
                 reply.Byte(&H26) : reply.Byte(CByte(sizes(column)))
             Else
-                reply.Byte(&HE7) : reply.UnsignedShort(8000) : reply.Bytes({9, 4, &HD0, 0, &H34})
+                reply.Byte(&HE7) : reply.UnsignedShort(8000) : reply.Bytes(Collation)
             End If
             reply.BVarChar(reader.GetName(column))
         Next
